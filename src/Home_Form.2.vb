@@ -38,10 +38,9 @@ Partial Public Class Home_Form
 #Region "Initialize ComboBoxes, labels and Such"
 
     ''' <summary>
-    ''' There is no Handles clause here, so this runs only when it is attached to the form's Load
-    ''' event.
+    ''' Runs on the form's Load event, through its Handles clause.
     ''' </summary>
-    Public Sub Home_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub Home_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Starts hidden so no failure message shows before any connect attempt.
         Auto_Connect_FailedLabel.Visible = False
         ' This runs before the combo box indexes are set below, so any change handlers they raise
@@ -59,6 +58,42 @@ Partial Public Class Home_Form
         Color_Selected_ComboBox.SelectedIndex = 0
         ' The index counts from 0, so 3 opens the fourth tab.
         TabControl1.SelectedIndex = 3
+    End Sub
+
+    ''' <summary>
+    ''' The tabs that work on a clock stay disabled until one is connected; About, where a clock is
+    ''' connected, and Manual stay usable.
+    ''' </summary>
+    Private Sub Tabs_NOT_Connected()
+        Synchronize_Tab.Enabled = False
+        Time_Date_Tab.Enabled = False
+        Led_Tube_Tab.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Shows the manual that ships beside the program.
+    ''' </summary>
+    Private Sub Load_Manual()
+        Manual_TextBox.Text = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Manual.txt"))
+    End Sub
+
+#End Region
+
+#Region "Time/Date and Led/Tube settings"
+
+    Private Sub Show_What_ComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Show_What_ComboBox.SelectedIndexChanged
+        ' Index 0 is "Time/Date"; with "Time" the clock shows no date, so there is no date interval.
+        Dim Shows_Date As Boolean = Show_What_ComboBox.SelectedIndex = 0
+        Show_Date_Interval_ComboBox.Enabled = Shows_Date
+        Time_Date_Interval_Label.Enabled = Shows_Date
+    End Sub
+
+    Private Sub Brightness_Day_Combobox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Brightness_Day_Combobox.SelectedIndexChanged
+        ' The night level is the dimmed one. Night's list starts with OFF, so night index n is the
+        ' same level as day index n - 1.
+        If Brightness_Night_Combobox.SelectedIndex > Brightness_Day_Combobox.SelectedIndex + 1 Then
+            Brightness_Night_Combobox.SelectedIndex = Brightness_Day_Combobox.SelectedIndex + 1
+        End If
     End Sub
 
 #End Region
